@@ -5,7 +5,8 @@ cd "$(dirname "$0")"
 if ! command -v mono >/dev/null || ! command -v xvfb-run >/dev/null || ! command -v xauth >/dev/null || ! command -v pg_ctlcluster >/dev/null; then
     apt-get update && DEBIAN_FRONTEND=noninteractive apt-get install -y mono-complete xvfb xauth postgresql
 fi
-service postgresql start
+# A server that no longer runs can leave its socket lock behind, naming a pid that another process may have now.
+pg_isready -q || { rm -f /var/run/postgresql/.s.PGSQL.*.lock; service postgresql start; }
 sql() { runuser -u postgres -- psql -qtAc "$1"; }
 [ "$(sql "SELECT 1 FROM pg_roles WHERE rolname = 'northwind'")" = 1 ] || sql "CREATE ROLE northwind LOGIN PASSWORD 'northwind'"
 if [ "$(sql "SELECT 1 FROM pg_database WHERE datname = 'northwind'")" != 1 ]; then
