@@ -20,7 +20,7 @@ Friend Class frmSuppliers
 
     Private Sub cmdNew_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdNew.Click
         Dim s As Supplier
-        Dim newName As String = InputDialog.InputBox("Please enter the name of the new supplier:", "", "")
+        Dim newName As String = Interaction.InputBox("Please enter the name of the new supplier:", "", "")
         ' Cancel or empty input ends here, because VB string comparison treats Nothing and ""
         ' alike.
         If newName = Nothing Then Exit Sub
@@ -49,7 +49,7 @@ Friend Class frmSuppliers
         ' keep.
         s = Suppliers.Item(lstSuppliers.Text)
 
-        newName = InputDialog.InputBox("Please enter the new supplier name for '" & s.Name & "'.", "", s.Name)
+        newName = Interaction.InputBox("Please enter the new supplier name for '" & s.Name & "'.", "", s.Name)
         newName = newName.Trim()
 
         If newName = Nothing Then Exit Sub
