@@ -18,7 +18,9 @@ if [ -n "$fresh" ] || [ "$1" = test ]; then
     PGPASSWORD=northwind psql -q -v ON_ERROR_STOP=1 -h localhost -U northwind -d northwind -f NorthwindDatabase/schema.sql
 fi
 if [ "$1" = test ]; then
-    xvfb-run -a dotnet test tests/NorthwindTests.vbproj
+    # After ten refused display numbers, xvfb-run runs the tests with no X server:
+    # start at a number of this run's own, past those that other X servers take first, and show what the server prints.
+    xvfb-run -n $((RANDOM % 30000 + 100)) -a -e /dev/stderr dotnet test tests/NorthwindTests.vbproj
 else
     dotnet build src -c Release
     if [ -n "$DISPLAY" ]; then mono src/bin/Release/net48/Northwind.exe; else xvfb-run -a mono src/bin/Release/net48/Northwind.exe; fi
